@@ -54,4 +54,20 @@ Public Class VNMessageBoxTests
         Assert.InRange(DateTime.Parse(parts(0)), before, DateTime.Now)
         Assert.Equal(second.ToString(), parts(1))
     End Sub
+
+    <Fact>
+    Public Sub LocalizationPutsVietnameseTextsOnTheBoxButtonsAndTheGrid()
+        Call New clsLocalization().Localization()
+        Dim box As SeenBox = SeenBox.Answer(DialogResult.Cancel, Sub() VNMessageBox.ShowQuestionMessage("Lưu?", MessageBoxButtons.OKCancel))
+        Assert.Equal("Đồng ý|Hủy", String.Join("|", box.Buttons.Values))
+        box = SeenBox.Answer(DialogResult.Yes, Sub() VNMessageBox.ShowQuestionMessage("Xóa dòng này?"))
+        Assert.Equal("Có|Không", String.Join("|", box.Buttons.Values))
+
+        With Infragistics.Win.UltraWinGrid.Resources.Customizer
+            Assert.Equal("(Trống)", .GetCustomizedString("RowFilterDialogBlanksItem"))
+            Assert.Equal("Tổng", .GetCustomizedString("SummaryTypeSum"))
+            Assert.Equal("Xóa dòng", .GetCustomizedString("DeleteSingleRowMessageTitle"))
+            Assert.Equal(ProductName, .GetCustomizedString("DataErrorMessageTitle"))
+        End With
+    End Sub
 End Class
