@@ -29,13 +29,12 @@ Namespace Global.Infragistics.Win.UltraMessageBox
                     layout.Controls.Add(New PictureBox With {.Image = icon.ToBitmap(), .Size = icon.Size}, 0, 0)
                 End If
                 layout.Controls.Add(New Label With {.Text = info.Text, .AutoSize = True, .MaximumSize = New Size(600, 0)}, 1, 0)
-                Dim row As New FlowLayoutPanel With {.AutoSize = True, .Anchor = AnchorStyles.Right}
+                Dim row As New FlowLayoutPanel With {.AutoSize = True, .WrapContents = False, .Anchor = AnchorStyles.Right}
                 For Each result As DialogResult In ResultsOf(info.Buttons)
                     Dim text As String = Infragistics.Win.Resources.Customizer.GetCustomizedString("MessageBoxButton" & result.ToString())
                     row.Controls.Add(New Button With {.Text = If(text, result.ToString()), .DialogResult = result})
                 Next
-                layout.Controls.Add(row, 0, 1)
-                layout.SetColumnSpan(row, 2)
+                layout.Controls.Add(row, 1, 1)
                 box.Controls.Add(layout)
                 box.AcceptButton = CType(row.Controls(0), Button)
                 Return box.ShowDialog()
