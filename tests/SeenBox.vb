@@ -8,7 +8,7 @@ Friend Class SeenBox
 
     ''' <summary>
     ''' Runs show while a timer answers the box it opens: clicks the button whose result is click, or
-    ''' closes the box where there is no such button, so that no test waits for ever.
+    ''' closes the box where there is no such button or the click left it open, so that no test waits for ever.
     ''' </summary>
     Public Shared Function Answer(ByVal click As DialogResult, ByVal show As Action) As SeenBox
         Dim seen As SeenBox = Nothing
@@ -16,7 +16,8 @@ Friend Class SeenBox
             AddHandler timer.Tick,
                 Sub()
                     For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                        timer.Stop()
+                        ' A box still open after its button was clicked is closed.
+                        If seen IsNot Nothing Then box.Close() : Continue For
                         seen = New SeenBox With {.Caption = box.Text, .Icon = box.Icon}
                         Dim controls As List(Of Control) = AllControls(box)
                         seen.Text = controls.OfType(Of Label)().Single().Text

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' The boxes share VNMessageBox's one info object and manager, so the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
