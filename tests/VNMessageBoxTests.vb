@@ -35,6 +35,10 @@ Public Class VNMessageBoxTests
         box = SeenBox.Answer(DialogResult.Yes, Sub() result = VNMessageBox.ShowQuestionMessage("Xóa dòng này?"))
         Assert.Equal(DialogResult.Yes, result)
         Assert.Same(SystemIcons.Exclamation, box.Icon)
+
+        ' Closed without a click, a box answers with its last button, never a result it does not show.
+        SeenBox.Answer(DialogResult.Cancel, Sub() result = VNMessageBox.ShowQuestionMessage("Xóa dòng này?"))
+        Assert.Equal(DialogResult.No, result)
     End Sub
 
     <Fact>

@@ -10,7 +10,8 @@ Namespace Global.Infragistics.Win.UltraMessageBox
     Public Class UltraMessageBoxManager
         ''' <summary>
         ''' Shows info in a modal dialog and returns the result of the button clicked. Button texts
-        ''' come from the Infragistics.Win customizer ("MessageBoxButton" + the button's name).
+        ''' come from the Infragistics.Win customizer ("MessageBoxButton" + the button's name). Closed
+        ''' without a click, the box answers with its last button, so the answer is always one of its buttons.
         ''' </summary>
         Public Function ShowMessageBox(ByVal info As UltraMessageBoxInfo) As DialogResult
             Using box As New Form
@@ -30,14 +31,16 @@ Namespace Global.Infragistics.Win.UltraMessageBox
                 End If
                 layout.Controls.Add(New Label With {.Text = info.Text, .AutoSize = True, .MaximumSize = New Size(600, 0)}, 1, 0)
                 Dim row As New FlowLayoutPanel With {.AutoSize = True, .WrapContents = False, .Anchor = AnchorStyles.Right}
-                For Each result As DialogResult In ResultsOf(info.Buttons)
+                Dim results As DialogResult() = ResultsOf(info.Buttons)
+                For Each result As DialogResult In results
                     Dim text As String = Infragistics.Win.Resources.Customizer.GetCustomizedString("MessageBoxButton" & result.ToString())
                     row.Controls.Add(New Button With {.Text = If(text, result.ToString()), .DialogResult = result})
                 Next
                 layout.Controls.Add(row, 1, 1)
                 box.Controls.Add(layout)
                 box.AcceptButton = CType(row.Controls(0), Button)
-                Return box.ShowDialog()
+                Dim answer As DialogResult = box.ShowDialog()
+                Return If(Array.IndexOf(results, answer) < 0, results(results.Length - 1), answer)
             End Using
         End Function
 
